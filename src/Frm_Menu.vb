@@ -68,18 +68,18 @@ Public Class Frm_Menu
             BT_NomeRichiedi.Enabled = False
             ' Images are read from Immagini under the current working directory, not the
             ' executable folder. Image.FromFile throws if the file is not found there.
-            LBL_OUT1.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
-            LBL_OUT2.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
-            LBL_OUT3.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
-            LBL_OUT4.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
-            LBL_OUT1T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
-            LBL_OUT2T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
-            LBL_OUT3T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
-            LBL_OUT4T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
-            LBL_IN1.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
-            LBL_IN2.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
-            LBL_IN3.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
-            LBL_IN4.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
+            LBL_OUT1.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
+            LBL_OUT2.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
+            LBL_OUT3.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
+            LBL_OUT4.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
+            LBL_OUT1T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
+            LBL_OUT2T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
+            LBL_OUT3T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
+            LBL_OUT4T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
+            LBL_IN1.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
+            LBL_IN2.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
+            LBL_IN3.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
+            LBL_IN4.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
 
         End If
         Txt_Invia.Text = ""
@@ -413,9 +413,9 @@ Public Class Frm_Menu
             Invio_Comando(3, "1", TXT_Tempo.Text)
             ' The lamp follows the local check state. A later OUT reply overwrites it.
             If Chk_1T_OUT.Checked = True Then
-                LBL_OUT1T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Rosso.JPG")
+                LBL_OUT1T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Rosso.JPG")
             Else
-                LBL_OUT1T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
+                LBL_OUT1T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
             End If
         Else
             Chk_1T_OUT.Checked = False
@@ -429,9 +429,9 @@ Public Class Frm_Menu
         If IsNumeric(TXT_Tempo.Text) And TXT_Tempo.Text.Length = 2 Then
             Invio_Comando(3, "2", TXT_Tempo.Text)
             If Chk_2T_OUT.Checked = True Then
-                LBL_OUT2T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Rosso.JPG")
+                LBL_OUT2T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Rosso.JPG")
             Else
-                LBL_OUT2T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
+                LBL_OUT2T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
             End If
         Else
             Chk_2T_OUT.Checked = False
@@ -445,9 +445,9 @@ Public Class Frm_Menu
         If IsNumeric(TXT_Tempo.Text) And TXT_Tempo.Text.Length = 2 Then
             Invio_Comando(3, "3", TXT_Tempo.Text)
             If Chk_3T_OUT.Checked = True Then
-                LBL_OUT3T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Rosso.JPG")
+                LBL_OUT3T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Rosso.JPG")
             Else
-                LBL_OUT3T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
+                LBL_OUT3T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
             End If
         Else
             Chk_3T_OUT.Checked = False
@@ -461,9 +461,9 @@ Public Class Frm_Menu
         If IsNumeric(TXT_Tempo.Text) And TXT_Tempo.Text.Length = 2 Then
             Invio_Comando(3, "4", TXT_Tempo.Text)
             If Chk_4T_OUT.Checked = True Then
-                LBL_OUT4T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Rosso.JPG")
+                LBL_OUT4T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Rosso.JPG")
             Else
-                LBL_OUT4T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
+                LBL_OUT4T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
             End If
         Else
             Chk_4T_OUT.Checked = False
@@ -489,52 +489,52 @@ Public Class Frm_Menu
             Case 1  '1 = out
                 If letto_temp.Length = 10 Then
                     If Mid(letto_temp, 6, 1) = "1" Then
-                        LBL_OUT1.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Rosso.JPG")
-                        LBL_OUT1T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Rosso.JPG")
+                        LBL_OUT1.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Rosso.JPG")
+                        LBL_OUT1T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Rosso.JPG")
                         ' Setting Checked from code does not raise Click, so updating the boxes
                         ' from a reply sends no command back. The bistable and monostable boxes
                         ' both mirror the same output bit.
                         Chk_1_OUT.Checked = True
                         Chk_1T_OUT.Checked = True
                     Else
-                        LBL_OUT1.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
-                        LBL_OUT1T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
+                        LBL_OUT1.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
+                        LBL_OUT1T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
                         Chk_1_OUT.Checked = False
                         Chk_1T_OUT.Checked = False
                     End If
 
                     If Mid(letto_temp, 7, 1) = "1" Then
-                        LBL_OUT2.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Rosso.JPG")
-                        LBL_OUT2T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Rosso.JPG")
+                        LBL_OUT2.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Rosso.JPG")
+                        LBL_OUT2T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Rosso.JPG")
                         Chk_2_OUT.Checked = True
                         Chk_2T_OUT.Checked = True
                     Else
-                        LBL_OUT2.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
-                        LBL_OUT2T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
+                        LBL_OUT2.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
+                        LBL_OUT2T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
                         Chk_2_OUT.Checked = False
                         Chk_2T_OUT.Checked = False
                     End If
 
                     If Mid(letto_temp, 8, 1) = "1" Then
-                        LBL_OUT3.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Rosso.JPG")
-                        LBL_OUT3T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Rosso.JPG")
+                        LBL_OUT3.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Rosso.JPG")
+                        LBL_OUT3T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Rosso.JPG")
                         Chk_3_OUT.Checked = True
                         Chk_3T_OUT.Checked = True
                     Else
-                        LBL_OUT3.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
-                        LBL_OUT3T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
+                        LBL_OUT3.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
+                        LBL_OUT3T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
                         Chk_3_OUT.Checked = False
                         Chk_3T_OUT.Checked = False
                     End If
 
                     If Mid(letto_temp, 9, 1) = "1" Then
-                        LBL_OUT4.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Rosso.JPG")
-                        LBL_OUT4T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Rosso.JPG")
+                        LBL_OUT4.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Rosso.JPG")
+                        LBL_OUT4T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Rosso.JPG")
                         Chk_4_OUT.Checked = True
                         Chk_4T_OUT.Checked = True
                     Else
-                        LBL_OUT4.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
-                        LBL_OUT4T.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
+                        LBL_OUT4.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
+                        LBL_OUT4T.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
                         Chk_4T_OUT.Checked = False
                         Chk_4_OUT.Checked = False
                     End If
@@ -543,27 +543,27 @@ Public Class Frm_Menu
             Case 2  '2 = in
                 If letto_temp.Length = 10 Then
                     If Mid(letto_temp, 6, 1) = "1" Then
-                        LBL_IN1.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Rosso.JPG")
+                        LBL_IN1.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Rosso.JPG")
                     Else
-                        LBL_IN1.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
+                        LBL_IN1.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
                     End If
 
                     If Mid(letto_temp, 7, 1) = "1" Then
-                        LBL_IN2.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Rosso.JPG")
+                        LBL_IN2.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Rosso.JPG")
                     Else
-                        LBL_IN2.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
+                        LBL_IN2.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
                     End If
 
                     If Mid(letto_temp, 8, 1) = "1" Then
-                        LBL_IN3.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Rosso.JPG")
+                        LBL_IN3.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Rosso.JPG")
                     Else
-                        LBL_IN3.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
+                        LBL_IN3.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
                     End If
 
                     If Mid(letto_temp, 9, 1) = "1" Then
-                        LBL_IN4.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Rosso.JPG")
+                        LBL_IN4.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Rosso.JPG")
                     Else
-                        LBL_IN4.Image = Image.FromFile(CurDir() & "\Immagini\OUT_B_Grigio.JPG")
+                        LBL_IN4.Image = Image.FromFile(CurDir() & "/Immagini/OUT_B_Grigio.JPG")
                     End If
                 End If
 
