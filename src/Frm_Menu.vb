@@ -106,6 +106,7 @@ Public Class Frm_Menu
         If AxMSComm.PortOpen = True Then
             COMOpened = True
             n = AxMSComm.CommPort
+            AxMSComm.PortOpen = False
         End If
 
         'cancella e ricarica il combo con tutte le COM disponibili...
@@ -136,8 +137,8 @@ Public Class Frm_Menu
             Cmb_COM.Text = ""
         End If
 
-        ' The port that was open before the scan is reopened, because the probe loop closes
-        ' whatever it opens.
+        ' The port that was open before the scan, closed so that the probe loop can use the
+        ' control, is reopened.
         If COMOpened = True Then
             COMOpened = False
             AxMSComm.CommPort = n
@@ -599,6 +600,7 @@ Public Class Frm_Menu
             Exit Sub
         Else
             Timer_Nome.Enabled = False
+            conta = 0
         End If
 
     End Sub
