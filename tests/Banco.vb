@@ -3,6 +3,7 @@
 Module Banco
 
     Public ReadOnly Cartella As String = AppDomain.CurrentDomain.BaseDirectory
+    Public Const Scheda As String = "mono Scheda.exe 1010"
 
     Public Class Porta
         Implements IDisposable
@@ -25,6 +26,12 @@ Module Banco
             Attendi(Function() IO.File.Exists(link))
         End Sub
 
+        Public Function Comandi() As String
+            SyncLock Ricevuti
+                Return String.Join("|", Ricevuti)
+            End SyncLock
+        End Function
+
         Public Sub Dispose() Implements IDisposable.Dispose
             socat.Kill()
             socat.WaitForExit()
@@ -32,13 +39,15 @@ Module Banco
 
     End Class
 
-    ''' <summary>Creates and shows the main form in a fresh working folder state.</summary>
-    Public Function Avvia() As Frm_Menu
+    ''' <summary>Creates and shows the main form, as a fresh start of the program, and connects it.</summary>
+    Public Function Avvia(Optional ByVal connetti As Boolean = True) As Frm_Menu
         ChDir(Cartella)
         conta = 0
+        letto_temp = ""
         Dim form As New Frm_Menu()
         form.Show()
         Application.DoEvents()
+        If connetti Then form.Bt_Connetti.PerformClick()
         Return form
     End Function
 
@@ -51,6 +60,28 @@ Module Banco
             Threading.Thread.Sleep(10)
         Loop
         Return True
+    End Function
+
+    Public Sub Aspetta(ByVal ms As Integer)
+        Attendi(Function() False, ms)
+    End Sub
+
+    ''' <summary>Raises a control's event as a user's click or key press does.</summary>
+    Public Sub Evento(ByVal controllo As Control, ByVal metodo As String, ByVal args As EventArgs)
+        controllo.GetType().GetMethod(metodo, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(controllo, {args})
+    End Sub
+
+    Public Sub Clicca(ByVal casella As CheckBox)
+        Evento(casella, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>One letter a lamp: R red, G grey, - none.</summary>
+    Public Function Lampade(ParamArray ByVal etichette() As Label) As String
+        Return String.Concat(etichette.Select(Function(l) If(l.Image Is Nothing, "-", If(CType(l.Image, Drawing.Bitmap).GetPixel(8, 8).G < 64, "R", "G"))))
+    End Function
+
+    Public Function Spunte(ParamArray ByVal caselle() As CheckBox) As String
+        Return String.Concat(caselle.Select(Function(c) If(c.Checked, "1", "0")))
     End Function
 
     Public Sub PulisciPorte()

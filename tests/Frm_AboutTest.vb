@@ -3,7 +3,7 @@ Public Class Frm_AboutTest
 
     <Fact>
     Public Sub Menu_Info_MostraVersioneProdottoProduttoreELingua()
-        Dim form As Frm_Menu = Avvia()
+        Dim form As Frm_Menu = Avvia(False)
         Dim letto As String = Nothing
         Dim chiudi As New Timer With {.Interval = 100}
         AddHandler chiudi.Tick, Sub()
