@@ -58,7 +58,6 @@ Namespace Global.AxMSCommLib
 
         Public WriteOnly Property Output As String
             Set(ByVal value As String)
-                If fd < 0 Then Throw New InvalidOperationException("Porta chiusa")
                 Dim data As Byte() = Latin1.GetBytes(value)
                 write(fd, data, New IntPtr(data.Length))
             End Set
@@ -78,8 +77,8 @@ Namespace Global.AxMSCommLib
             Dim n As Integer = read(fd, buf, New IntPtr(buf.Length)).ToInt32()
             If n <= 0 Then Exit Sub
             received &= Latin1.GetString(buf, 0, n)
+            If RThreshold < 1 Then Exit Sub
             For i As Integer = 1 To n
-                If RThreshold < 1 OrElse fd < 0 Then Exit For
                 RaiseEvent OnComm(Me, EventArgs.Empty)
             Next
         End Sub
