@@ -92,7 +92,7 @@ Public Class Frm_Menu
         ' MSComm expects the Settings string as "baud,parity,databits,stopbits", for example
         ' "9600,N,8,1".
         AxMSComm.Settings = BaudRate & "," & Parita & "," & bitDati & "," & bitStop
-        ' RThreshold 1 raises OnComm for every received character, and InputLen 1 makes each read
+        ' RThreshold 1 raises OnComm when any character waits to be read, and InputLen 1 makes each read
         ' return one character. AxMSComm_OnComm depends on this because it matches single "*" and
         ' "#" characters.
         AxMSComm.RThreshold = 1
@@ -387,7 +387,7 @@ Public Class Frm_Menu
         Dim Buffer As String
 
         'SE CI SONO CARATTERI PRONTI A ESSERE LETTI IN INGRESSO...
-        If AxMSComm.InputLen > 0 Then  'CARICA DATI INGRESSO IN BUFFER
+        Do While AxMSComm.InBufferCount > 0  'CARICA DATI INGRESSO IN BUFFER
             Buffer = AxMSComm.Input    'SCRITTA IN BUFFER COMPLETA
             letto_temp = letto_temp & Buffer
 
@@ -402,7 +402,7 @@ Public Class Frm_Menu
                     Call Controlla_Risposta()
                     letto_temp = ""
             End Select
-        End If
+        Loop
 
     End Sub
 

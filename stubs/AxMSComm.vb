@@ -63,6 +63,12 @@ Namespace Global.AxMSCommLib
             End Set
         End Property
 
+        Public ReadOnly Property InBufferCount As Short
+            Get
+                Return received.Length
+            End Get
+        End Property
+
         Public ReadOnly Property Input As String
             Get
                 Dim count As Integer = received.Length
@@ -77,10 +83,9 @@ Namespace Global.AxMSCommLib
             Dim n As Integer = read(fd, buf, New IntPtr(buf.Length)).ToInt32()
             If n <= 0 Then Exit Sub
             received &= Latin1.GetString(buf, 0, n)
-            If RThreshold < 1 Then Exit Sub
-            For i As Integer = 1 To n
-                RaiseEvent OnComm(Me, EventArgs.Empty)
-            Next
+            ' Like the control, one event for what has arrived since the last poll, however many
+            ' characters that is.
+            If RThreshold > 0 Then RaiseEvent OnComm(Me, EventArgs.Empty)
         End Sub
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -43,7 +43,7 @@ Public Class RegoleTest
     End Sub
 
     <Fact>
-    Public Sub Risposte_LunghezzaErrataOTitoloIgnoto_SoloNelLog_CaratteriPrimaDiAsteriscoScartati()
+    Public Sub Risposte_LunghezzaErrataOTitoloIgnoto_SoloNelLog_CaratteriPrimaDiAsteriscoScartati_ArrivateInsiemeLetteTutte()
         Ricevi("*/OUT11110#")
         Ricevi("*/INP111#")
         Ricevi("*/XYZ1111#")
@@ -53,6 +53,10 @@ Public Class RegoleTest
 
         Ricevi("ab*/INP1001#")
         Assert.Equal("-----RGGR", Lampade())
+
+        form.Txt_Invia.Text = "*/OUT1000#*/INP0110#"
+        form.Bt_Invia.PerformClick()
+        Assert.True(Attendi(Function() Lampade() = "RGGGRGRRG"))
     End Sub
 
     <Fact>
