@@ -272,7 +272,9 @@ Public Class Frm_Menu
     Private Sub Timer_OUT_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_OUT.Tick
 
         ' One command goes out per 1000 ms tick, for outputs 1 to 4 in turn. On the fifth tick the
-        ' timer stops and conta goes back to 0, ready for the next run.
+        ' timer stops and conta goes back to 0, ready for the next run. While Timer_Nome is still
+        ' writing the name, the tick waits for the next one, so the two frames don't mix.
+        If Timer_Nome.Enabled Then Exit Sub
         conta = conta + 1
 
         If conta > 4 Then
@@ -324,7 +326,7 @@ Public Class Frm_Menu
                     ' by Timer_Nome. The log entry below is therefore written before the frame has
                     ' actually gone out.
                     nome = "*/NAM:" & Chr(34) & variabile & Chr(34) & Chr(13)
-                    conta = 0
+                    conta_nome = 0
                     Timer_Nome.Enabled = True
                     TXT_LOG.AppendText("INVIATO: */NAM:" & Chr(34) & variabile & Chr(34) & Chr(13) & Chr(10))
             End Select
@@ -591,16 +593,14 @@ Public Class Frm_Menu
 
     Private Sub Timer_Nome_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Nome.Tick
 
-        ' Timer_OUT uses the same counter conta, so a tick from either timer moves both sequences
-        ' forward.
-        conta = conta + 1
+        ' The name has its own counter conta_nome and leaves Timer_OUT's conta alone.
+        conta_nome = conta_nome + 1
 
-        If conta <= Len(nome) Then
-            AxMSComm.Output = Mid(nome, conta, 1)
+        If conta_nome <= Len(nome) Then
+            AxMSComm.Output = Mid(nome, conta_nome, 1)
             Exit Sub
         Else
             Timer_Nome.Enabled = False
-            conta = 0
         End If
 
     End Sub
