@@ -24,7 +24,7 @@ Public Class Frm_About
 
 
     Private Sub Frm_About_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Lbl_versione.Text = Mid$(Application.ProductVersion, 1, 3)
+        Lbl_versione.Text = String.Join(".", Application.ProductVersion.Split("."c), 0, 2)
         Lbl_Nome.Text = Application.ProductName
         Lbl_Produttore.Text = Application.CompanyName
         Lbl_Lingua.Text = "Italiano"

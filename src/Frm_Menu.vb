@@ -173,7 +173,7 @@ Public Class Frm_Menu
             ' The port number is what follows "COM". For example, "COM12" gives "12".
             COM = Mid(Cmb_COM.Text, 4, Len(Cmb_COM.Text) - 3)
 
-            If (Val(COM) >= 1 Or Val(COM) <= 30) And (COM <> "") Then
+            If (Val(COM) >= 1 And Val(COM) <= 30) And (COM <> "") Then
                 On Error Resume Next
                 ' With errors ignored, a failed open shows up only as PortOpen still being False,
                 ' which is checked next.
