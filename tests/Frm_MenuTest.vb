@@ -1,4 +1,4 @@
-' One test for each job of the main form, with the board stand-in on a pseudo-terminal.
+' One test for each command of the main form, with the board stand-in on a pseudo-terminal.
 <Collection("Forms")>
 Public Class Frm_MenuTest
     Implements IDisposable

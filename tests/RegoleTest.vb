@@ -1,5 +1,5 @@
-' The rules and error paths that the jobs rest on. An echo on the pseudo-terminal sends back
-' what Invia sends, so a test can hand the form any reply.
+' The rules and error paths that the form's commands rest on. An echo on the pseudo-terminal
+' sends back what Invia sends, so a test can hand the form any reply.
 <Collection("Forms")>
 Public Class RegoleTest
     Implements IDisposable
